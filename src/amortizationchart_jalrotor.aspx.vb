@@ -14,12 +14,12 @@ Partial Public Class EMIChart
     End Enum
 
     ''' <summary>
-    ''' Shared, so one copy of these totals serves every request in the application; uxShow_Click
-    ''' zeroes them before each run and Total adds into them.
+    ''' The totals of one request's chart; uxShow_Click zeroes them before each run and Total adds
+    ''' into them.
     ''' </summary>
-    Public Shared prinInstsum As Double = 0
-    Public Shared intInstSum As Double = 0
-    Public Shared totInstSum As Double = 0
+    Public prinInstsum As Double = 0
+    Public intInstSum As Double = 0
+    Public totInstSum As Double = 0
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If (Not IsPostBack) Then
@@ -96,7 +96,7 @@ Partial Public Class EMIChart
         End If
         ' A lone "." would fail that numeric conversion, so it is rejected first.
         If uxLoanPeriod.Text = "." Then
-            Pelravia.UserControls.MessageBox.Show(" Loan Amount should be greater than 0.0")
+            Pelravia.UserControls.MessageBox.Show(" Loan Period should be greater than 0.0")
             IsValid = False
             Return IsValid
         End If
@@ -255,7 +255,7 @@ Partial Public Class EMIChart
         Else
             uxPrincipalRepaymentFrequency.SelectedIndex = 0
         End If
-        If uxInterestRepaymentFrequency.Text <> "--Select--" Then
+        If uxInterestRepaymentFrequency.Text <> "Select" Then
             ' The installment count is only worked out here, so it reflects the loan period as
             ' entered when the frequency was picked. Passing uxFirstInstallmentDate.Text ByRef
             ' also overwrites that date.

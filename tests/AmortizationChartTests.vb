@@ -46,10 +46,18 @@ Public Class AmortizationChartTests
         Assert.Equal(New Date(2026, 4, 30), Date.Parse(page.Value("uxFirstInstallmentDate$uxDate")))
     End Sub
 
+    <Fact>
+    Public Sub Choosing_the_prompt_again_resets_the_principal_frequency()
+        Dim page As PageSession = Loan("1008")
+        page.Choose("uxInterestRepaymentFrequency", "Select")
+        Assert.Equal("Select", page.Selected("uxPrincipalRepaymentFrequency"))
+    End Sub
+
     <Theory>
     <InlineData("Enter Loan Amount", "uxLoanAmount=")>
     <InlineData("Select Disbrushment Date ", "uxDisbursementDate$uxDate=abc")>
     <InlineData("Enter Interest Rate", "uxInterestRate=")>
+    <InlineData(" Loan Period should be greater than 0.0", "uxLoanPeriod=.")>
     <InlineData(" Period should be greater than 0", "uxLoanPeriod=0")>
     <InlineData("Interest Rate should be less than 100", "uxInterestRate=100")>
     Public Sub Show_answers_an_incomplete_loan_with_its_message(ByVal message As String, ByVal change As String)
