@@ -1,3 +1,5 @@
+Imports System.Diagnostics
+Imports System.Text.RegularExpressions
 Imports Xunit
 
 ''' <summary>The page over HTTP, as a user's browser uses it.</summary>
@@ -118,5 +120,26 @@ Public Class AmortizationChartTests
         Assert.Equal("", page.Value("uxLoanAmount"))
         Assert.Equal("", page.Value("uxNoofInstal"))
         Assert.Equal("Select", page.Selected("uxPrincipalRepaymentFrequency"))
+    End Sub
+
+    <Fact>
+    Public Sub Key_filters_pass_a_number_and_block_the_rest()
+        Dim page As New PageSession(site)
+        Dim script As String = Regex.Match(page.Html, "<script type=""text/javascript"">((?:(?!</script>).)*function MaskMoney.*?)</script>", RegexOptions.Singleline).Groups(1).Value
+        ' Each key press answers for MaskMoney(event) and IsNumberKeyDecimal4(box); the last is a paste.
+        Dim harness As String = "
+            function press(value, key) {
+                var box = { value: value }, e = { charCode: key.charCodeAt(0), target: box };
+                window.event = e;
+                return [MaskMoney(e), IsNumberKeyDecimal4(box)];
+            }
+            var pasted = { value: '1a2.3.4' };
+            IsNumberKeyDecimal5(pasted);
+            console.log(JSON.stringify([press('1', '5'), press('1', '.'), press('1', 'a'), press('1.5', '.'), pasted.value]));"
+        Using node As Process = Process.Start(New ProcessStartInfo("node") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+            node.StandardInput.Write("var window = {};" & script & harness)
+            node.StandardInput.Close()
+            Assert.Equal("[[true,true],[true,true],[false,false],[false,false],""12.34""]", node.StandardOutput.ReadToEnd().Trim())
+        End Using
     End Sub
 End Class
