@@ -111,9 +111,11 @@ Public Class AmortizationChartTests
     End Sub
 
     <Fact>
-    Public Sub Cancel_clears_the_form_and_the_message()
+    Public Sub A_message_stays_until_Cancel_clears_it_with_the_form()
         Dim page As PageSession = Loan("1008", "uxLoanAmount=")
         page.Click("uxShow")
+        Assert.Equal("Enter Loan Amount", page.Message)
+        page.Choose("uxInterestRepaymentFrequency", "1010")
         Assert.Equal("Enter Loan Amount", page.Message)
         page.Click("uxCancel", "uxLoanAmount=5000")
         Assert.Equal("", page.Message)
