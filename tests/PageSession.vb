@@ -19,16 +19,16 @@ Public Class PageSession
     End Sub
 
     ''' <summary>Clicks a button, after setting the fields given as "uxName=value".</summary>
-    Public Function Click(ByVal button As String, ByVal ParamArray changes() As String) As String
-        Return Post(changes, button & "=" & button)
-    End Function
+    Public Sub Click(ByVal button As String, ByVal ParamArray changes() As String)
+        Post(changes, button & "=" & button)
+    End Sub
 
     ''' <summary>Chooses a value in a dropdown that posts back, after setting the fields given.</summary>
-    Public Function Choose(ByVal dropdown As String, ByVal value As String, ByVal ParamArray changes() As String) As String
-        Return Post(changes, dropdown & "=" & value, "__EVENTTARGET=" & Prefix & dropdown)
-    End Function
+    Public Sub Choose(ByVal dropdown As String, ByVal value As String, ByVal ParamArray changes() As String)
+        Post(changes, dropdown & "=" & value, "__EVENTTARGET=" & Prefix & dropdown)
+    End Sub
 
-    Private Function Post(ByVal changes() As String, ByVal ParamArray extra() As String) As String
+    Private Sub Post(ByVal changes() As String, ByVal ParamArray extra() As String)
         Dim form As New NameValueCollection()
         For Each input As Match In Regex.Matches(Html, "<input ([^>]*)>")
             Dim tag As String = input.Groups(1).Value
@@ -44,8 +44,7 @@ Public Class PageSession
         Using client As New WebClient()
             Html = Text.Encoding.UTF8.GetString(client.UploadValues(url, form))
         End Using
-        Return Html
-    End Function
+    End Sub
 
     ''' <summary>The text of the message label.</summary>
     Public ReadOnly Property Message() As String

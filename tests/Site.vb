@@ -11,17 +11,16 @@ Public Class Site
     Implements IDisposable
 
     Public ReadOnly Url As String
-    Public ReadOnly RepoRoot As String
     Private ReadOnly server As Process
 
     Public Sub New()
-        RepoRoot = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(RepoRoot, "start.sh"))
-            RepoRoot = Path.GetDirectoryName(RepoRoot.TrimEnd("/"c))
+        Dim repoRoot As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(repoRoot, "start.sh"))
+            repoRoot = Path.GetDirectoryName(repoRoot.TrimEnd("/"c))
         Loop
         Dim port As Integer = FreePortPair()
         Url = "http://127.0.0.1:" & port & "/AmortizationChart_JALROTOR.aspx"
-        Dim start As New ProcessStartInfo("bash", "start.sh") With {.WorkingDirectory = RepoRoot, .UseShellExecute = False}
+        Dim start As New ProcessStartInfo("bash", "start.sh") With {.WorkingDirectory = repoRoot, .UseShellExecute = False}
         start.EnvironmentVariables("PORT") = port.ToString()
         server = Process.Start(start)
         Dim deadline As DateTime = DateTime.Now.AddSeconds(90)
