@@ -143,6 +143,9 @@ Partial Public Class EMIChart
             uxAmortizationChartGrid.DataSource = Nothing
             uxAmortizationChartGrid.DataBind()
 
+            ' Worked out again here, so the count and first date follow the loan period and
+            ' disbursement date as they stand now, not as they were when the frequency was picked.
+            uxNoofInstal.Text = GetNoOfInstl(Val(uxLoanPeriod.Text), uxInterestRepaymentFrequency.SelectedValue, uxFirstInstallmentDate.Text).ToString()
             Dim dsTrxnFeeDetails As DataSet
             dsTrxnFeeDetails = New DataSet()
             Dim client As New RequestClient()
@@ -256,9 +259,8 @@ Partial Public Class EMIChart
             uxPrincipalRepaymentFrequency.SelectedIndex = 0
         End If
         If uxInterestRepaymentFrequency.Text <> "Select" Then
-            ' The installment count is only worked out here, so it reflects the loan period as
-            ' entered when the frequency was picked. Passing uxFirstInstallmentDate.Text ByRef
-            ' also overwrites that date.
+            ' uxShow_Click works the count out again before each run. Passing
+            ' uxFirstInstallmentDate.Text ByRef also overwrites that date.
             uxNoofInstal.Text = GetNoOfInstl(Val(uxLoanPeriod.Text), uxInterestRepaymentFrequency.SelectedValue, uxFirstInstallmentDate.Text).ToString()
         End If
     End Sub

@@ -101,6 +101,15 @@ Public Class AmortizationChartTests
     End Sub
 
     <Fact>
+    Public Sub Show_counts_the_installments_from_the_period_and_date_as_they_stand()
+        Dim page As PageSession = Loan("1010", "uxLoanPeriod=")
+        page.Click("uxShow", "uxLoanPeriod=12", "uxDisbursementDate$uxDate=31-Mar-2026")
+        Dim rows As List(Of String()) = page.ChartRows()
+        Assert.Equal(5, rows.Count)
+        Assert.Equal(New Date(2026, 6, 30), Date.Parse(rows(0)(1)))
+    End Sub
+
+    <Fact>
     Public Sub Back_returns_to_a_cleared_calculator()
         Dim page As PageSession = Loan("1008")
         page.Click("uxShow")
