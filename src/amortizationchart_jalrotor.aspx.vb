@@ -191,7 +191,6 @@ Partial Public Class EMIChart
         Try
             Dim Table As New DataTable
             Dim dataRow As DataRow
-            Dim GV As GridView = uxAmortizationChartGrid ' find your GridView here 
             If Not Me.ViewState("Totalvalue") Is Nothing Then
                 Table = Me.ViewState("Totalvalue")
             Else
@@ -213,9 +212,8 @@ Partial Public Class EMIChart
             dataRow("intInstl") = intInstSum
             dataRow("totalInstl") = totInstSum
             Table.Rows.Add(dataRow)
-            GV.DataSource = Table
-            GV.DataBind()
-            GV = Nothing
+            uxAmortizationChartGrid.DataSource = Table
+            uxAmortizationChartGrid.DataBind()
             ' After the rebind the last grid row is the totals row.
             uxAmortizationChartGrid.Rows(uxAmortizationChartGrid.Rows.Count - 1).Style.Add(HtmlTextWriterStyle.FontWeight, "Bold")
         Catch ex As Exception
