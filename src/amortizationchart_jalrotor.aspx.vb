@@ -146,17 +146,16 @@ Partial Public Class EMIChart
             ' Worked out again here, so the count and first date follow the loan period and
             ' disbursement date as they stand now, not as they were when the frequency was picked.
             uxNoofInstal.Text = GetNoOfInstl(Val(uxLoanPeriod.Text), uxInterestRepaymentFrequency.SelectedValue, uxFirstInstallmentDate.Text).ToString()
-            Dim dsTrxnFeeDetails As DataSet
-            dsTrxnFeeDetails = New DataSet()
+            Dim dsAmortizationChart As DataSet
             Dim client As New RequestClient()
             ' Val reads only the leading number, so "12abc" gives 12 and "abc" gives 0. Dates go
             ' as dd-MMM-yyyy text and the rate as two-decimal text, e.g. 9.5 becomes "9.50".
-            dsTrxnFeeDetails = client.GetAmortizationChart_JALROTOR(uxMethod.SelectedValue, Val(uxInstalAmt.Text), Val(uxNoofInstal.Text), uxInterestRepaymentFrequency.SelectedValue, uxInterestRepaymentFrequency.SelectedValue, 0, Val(uxLoanAmount.Text), Date.Parse(uxDisbursementDate.Text).ToString("dd-MMM-yyyy"), DateTime.Parse(uxFirstInstallmentDate.Text).ToString("dd-MMM-yyyy"), DateTime.Parse(uxFirstInterestInstallmentDate.Text).ToString("dd-MMM-yyyy"), Val(uxLoanPeriod.Text), Val(uxLoanPeriodUnit.SelectedValue), Double.Parse(Val(uxInterestRate.Text).ToString).ToString("#0.00"))
-            If (dsTrxnFeeDetails.Tables(0).Rows.Count > 0) Then
-                uxAmortizationChartGrid.DataSource = dsTrxnFeeDetails
+            dsAmortizationChart = client.GetAmortizationChart_JALROTOR(uxMethod.SelectedValue, Val(uxInstalAmt.Text), Val(uxNoofInstal.Text), uxInterestRepaymentFrequency.SelectedValue, uxInterestRepaymentFrequency.SelectedValue, 0, Val(uxLoanAmount.Text), Date.Parse(uxDisbursementDate.Text).ToString("dd-MMM-yyyy"), DateTime.Parse(uxFirstInstallmentDate.Text).ToString("dd-MMM-yyyy"), DateTime.Parse(uxFirstInterestInstallmentDate.Text).ToString("dd-MMM-yyyy"), Val(uxLoanPeriod.Text), Val(uxLoanPeriodUnit.SelectedValue), Double.Parse(Val(uxInterestRate.Text).ToString).ToString("#0.00"))
+            If (dsAmortizationChart.Tables(0).Rows.Count > 0) Then
+                uxAmortizationChartGrid.DataSource = dsAmortizationChart
                 uxAmortizationChartGrid.DataBind()
                 ' The service's rows are kept so AppendTotal can add the totals row under them.
-                Me.ViewState("Totalvalue") = dsTrxnFeeDetails.Tables(0)
+                Me.ViewState("Totalvalue") = dsAmortizationChart.Tables(0)
                 Total()
                 AppendTotal()
             End If
