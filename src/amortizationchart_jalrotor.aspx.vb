@@ -150,7 +150,7 @@ Partial Public Class EMIChart
             Dim client As New RequestClient()
             ' Val reads only the leading number, so "12abc" gives 12 and "abc" gives 0. Dates go
             ' as dd-MMM-yyyy text and the rate as two-decimal text, e.g. 9.5 becomes "9.50".
-            dsAmortizationChart = client.GetAmortizationChart_JALROTOR(uxMethod.SelectedValue, Val(uxInstalAmt.Text), Val(uxNoofInstal.Text), uxInterestRepaymentFrequency.SelectedValue, uxInterestRepaymentFrequency.SelectedValue, 0, Val(uxLoanAmount.Text), Date.Parse(uxDisbursementDate.Text).ToString("dd-MMM-yyyy"), DateTime.Parse(uxFirstInstallmentDate.Text).ToString("dd-MMM-yyyy"), DateTime.Parse(uxFirstInterestInstallmentDate.Text).ToString("dd-MMM-yyyy"), Val(uxLoanPeriod.Text), Val(uxLoanPeriodUnit.SelectedValue), Double.Parse(Val(uxInterestRate.Text).ToString).ToString("#0.00"))
+            dsAmortizationChart = client.GetAmortizationChart_JALROTOR(uxMethod.SelectedValue, Val(uxInstalAmt.Text), Val(uxNoofInstal.Text), uxInterestRepaymentFrequency.SelectedValue, uxInterestRepaymentFrequency.SelectedValue, 0, Val(uxLoanAmount.Text), Date.Parse(uxDisbursementDate.Text).ToString("dd-MMM-yyyy"), DateTime.Parse(uxFirstInstallmentDate.Text).ToString("dd-MMM-yyyy"), DateTime.Parse(uxFirstInterestInstallmentDate.Text).ToString("dd-MMM-yyyy"), Val(uxLoanPeriod.Text), Val(uxLoanPeriodUnit.SelectedValue), Val(uxInterestRate.Text).ToString("#0.00"))
             If (dsAmortizationChart.Tables(0).Rows.Count > 0) Then
                 uxAmortizationChartGrid.DataSource = dsAmortizationChart
                 uxAmortizationChartGrid.DataBind()
