@@ -25,14 +25,9 @@ Public Class AmortizationChartTests
         Dim page As New PageSession(site)
         Assert.Contains("id=""ctl00_CPH_HelpDesk_uxShow""", page.Html)
         Assert.Equal("1033", page.Selected("uxMethod"))
-        Assert.True(page.IsDisabled("select", "uxMethod"))
         Assert.Equal("69", page.Selected("uxLoanPeriodUnit"))
         Assert.True(IsDate(page.Value("uxFirstInstallmentDate$uxDate")))
-    End Sub
-
-    <Fact>
-    Public Sub Only_the_interest_frequency_of_the_dropdowns_is_left_to_the_user()
-        Dim page As New PageSession(site)
+        ' Only the interest frequency of the dropdowns is left to the user.
         For Each locked As String In {"uxMethod", "uxLoanPeriodUnit", "uxPrincipalRepaymentFrequency"}
             Assert.True(page.IsDisabled("select", locked), locked)
         Next
